@@ -36,6 +36,7 @@ Partial Class Form1
         '
         'Label1
         '
+        Me.Label1.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.White
@@ -60,6 +61,7 @@ Partial Class Form1
         '
         'GlassButton1
         '
+        Me.GlassButton1.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.GlassButton1.AutoSize = True
         Me.GlassButton1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.GlassButton1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
