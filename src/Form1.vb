@@ -61,6 +61,7 @@ Public Class Form1
         Me.Opacity = up
         If Me.Opacity >= 0.9 Then
             Timer2.Enabled = False
+            Timer1.Enabled = True
         End If
     End Sub
 
