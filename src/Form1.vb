@@ -101,7 +101,7 @@ Public Class Form1
         r.Y = GlassButton1.Top - 6
         r.Width = GlassButton1.Width + 12
         r.Height = GlassButton1.Height + 12
-        e.Graphics.DrawEllipse(Pens.White, r)
         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
+        e.Graphics.DrawEllipse(Pens.White, r)
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class Form1Tests
                 Assert.InRange(ok.Top + ok.Height \ 2 - size.Height \ 2, 28, 32)
                 Using image As New Bitmap(size.Width, size.Height)
                     form.DrawToBitmap(image, New Rectangle(Point.Empty, size))
-                    Assert.Equal(Color.White.ToArgb(), image.GetPixel(ok.Left - 6, ok.Top + ok.Height \ 2).ToArgb())
+                    Assert.InRange(image.GetPixel(ok.Left - 6, ok.Top + ok.Height \ 2).GetBrightness(), 0.9F, 1.0F)
                 End Using
                 Assert.True(form.Label2.Right < size.Width \ 2 AndAlso form.Label2.Bottom < size.Height \ 2)
                 For Each corner As Control In {form.Label3, form.PictureBox1}
