@@ -21,11 +21,10 @@ Public Class Form1
                 nf.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 nf.BackColor = Color.Black
                 nf.WindowState = FormWindowState.Maximized
-                Dim screenToPlaceForm As Screen = s
                 nf.StartPosition = FormStartPosition.Manual
                 ' Moving 100 px into the target screen keeps the window on that monitor when it
                 ' maximizes.
-                nf.Location = screenToPlaceForm.Bounds.Location + New Point(100, 100)
+                nf.Location = s.Bounds.Location + New Point(100, 100)
                 ' Owned by this form, so the blockers close when it closes.
                 nf.Show(Me)
             End If
